@@ -25,7 +25,7 @@ Public Class uartFrm
         Me.ConnectBtn1.Text = "Connect"
         Me.ConnectBtn2.Text = "Connect"
         Me.DisconBtn1.Text = "Disconnect"
-        Me.DisconBtn2.Text = "DIsconnect"
+        Me.DisconBtn2.Text = "Disconnect"
 
         Me.SerialAStatus.Text = "Serial A Status:"
         Me.SerialBStatus.Text = "Serial B Status:"
