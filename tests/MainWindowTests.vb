@@ -18,6 +18,7 @@ Public Class MainWindowTests
         OnUI(Sub() Main.EnglishMenuItem.PerformClick())
         Assert.False(Main.ChineseMenuItem.Checked)
         Assert.Equal("Serial Port Assistant", OnUI(Function() Main.Text))
+        Assert.Equal("Send", Main.SendBtn2.Text)
         Dim uart = Open(Of uartFrm)(AddressOf Main.UartMenuItem.PerformClick)
         Assert.Equal("Serial Port Setting", OnUI(Function() uart.Text))
         Assert.Equal("Disconnect", uart.DisconBtn2.Text)

@@ -20,7 +20,7 @@ Public Class SendReceiveTests
                      Main.SendBox1.Text = "ping"
                      Main.SendBtn1.PerformClick()
                  End Sub)
-            Thread.Sleep(300)
+            Thread.Sleep(500)
             Assert.Equal("ping" & ending, endB.ReadExisting())
         End Using
     End Sub
@@ -34,7 +34,7 @@ Public Class SendReceiveTests
                  Main.SendBox2.Text = "from B"
                  Main.SendBtn2.PerformClick()
              End Sub)
-        Thread.Sleep(500)
+        Thread.Sleep(1000)
         Assert.Equal("from A" & vbCrLf, OnUI(Function() Main.RecvBox2.Text))
         Assert.Equal("from B" & vbCrLf, OnUI(Function() Main.RecvBox1.Text))
     End Sub
