@@ -115,7 +115,7 @@ Public Class uartFrm
                 .ReadTimeout = -1  '超时时间
                 .WriteTimeout = -1
             End With
-            ' Index order must match the designer items "1", "1.5", "2".
+            ' Index order must match the designer items "1", "1.5", "2"; no selection gives One.
             Select Case StopbitCB1.SelectedIndex
                 Case 0
                     mainFrm.SerialPort1.StopBits = StopBits.One
@@ -124,7 +124,7 @@ Public Class uartFrm
                 Case 2
                     mainFrm.SerialPort1.StopBits = StopBits.Two
                 Case Else
-                    mainFrm.SerialPort1.StopBits = StopBits.None
+                    mainFrm.SerialPort1.StopBits = StopBits.One
             End Select
             ' Index order must match the designer items None, Odd, Even; no selection gives None.
             Select Case VerifyCB1.SelectedIndex
@@ -193,7 +193,7 @@ Public Class uartFrm
                 Case 2
                     mainFrm.SerialPort2.StopBits = StopBits.Two
                 Case Else
-                    mainFrm.SerialPort2.StopBits = StopBits.None
+                    mainFrm.SerialPort2.StopBits = StopBits.One
             End Select
             Select Case VerifyCB2.SelectedIndex
                 Case 0

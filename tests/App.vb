@@ -59,6 +59,7 @@ Module App
     Sub Close()
         Dim top = opened.Pop()
         OnUI(Sub() top.Item1.Close())
+        If Not top.Item2.AsyncWaitHandle.WaitOne(10000) Then Throw New TimeoutException()
         Main.EndInvoke(top.Item2)
     End Sub
 

@@ -37,6 +37,7 @@ Public Class SerialPortSettingTests
                  uart.PortCB2.SelectedItem = WireB
                  uart.BaudCB2.SelectedIndex = 5
                  uart.DatabitCB2.SelectedIndex = 0
+                 uart.StopbitCB2.SelectedIndex = -1
                  uart.DTR_DSR_CB2.Checked = True
                  uart.ConnectBtn2.PerformClick()
              End Sub)
