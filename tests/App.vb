@@ -31,11 +31,15 @@ Module App
         Throw New TimeoutException("no " & GetType(T).Name)
     End Function
 
-    ''' <summary>Runs a step on the UI thread; a step that blocks fails instead of hanging.</summary>
-    Function OnUI(Of T)(work As Func(Of T)) As T
-        Dim result = Main.BeginInvoke(work)
+    ''' <summary>Waits for a step on the UI thread; a step that blocks fails instead of hanging.</summary>
+    Private Function Finish(result As IAsyncResult) As Object
         If Not result.AsyncWaitHandle.WaitOne(10000) Then Throw New TimeoutException()
-        Return CType(Main.EndInvoke(result), T)
+        Return Main.EndInvoke(result)
+    End Function
+
+    ''' <summary>Runs a step on the UI thread and gives its result.</summary>
+    Function OnUI(Of T)(work As Func(Of T)) As T
+        Return CType(Finish(Main.BeginInvoke(work)), T)
     End Function
 
     Sub OnUI(work As Action)
@@ -59,8 +63,7 @@ Module App
     Sub Close()
         Dim top = opened.Pop()
         OnUI(Sub() top.Item1.Close())
-        If Not top.Item2.AsyncWaitHandle.WaitOne(10000) Then Throw New TimeoutException()
-        Main.EndInvoke(top.Item2)
+        Finish(top.Item2)
     End Sub
 
     ''' <summary>Leaves the program as it starts: no window open, both ports closed.</summary>
