@@ -111,9 +111,8 @@ Public Class uartFrm
                 .DataBits = Val(DatabitCB1.Text)
                 .ReadBufferSize = &H800  '输入缓冲区大小2048
                 .WriteBufferSize = &H800  '输出缓冲区大小2048
-                ' -1 is SerialPort.InfiniteTimeout, so reads and writes wait without limit.
-                .ReadTimeout = -1  '超时时间
-                .WriteTimeout = -1
+                .ReadTimeout = SerialPort.InfiniteTimeout  '超时时间
+                .WriteTimeout = SerialPort.InfiniteTimeout
             End With
             ' Index order must match the designer items "1", "1.5", "2"; no selection gives One.
             Select Case StopbitCB1.SelectedIndex
@@ -182,8 +181,8 @@ Public Class uartFrm
                 .DataBits = Val(DatabitCB2.Text)
                 .ReadBufferSize = &H800  '输入缓冲区大小2048
                 .WriteBufferSize = &H800  '输出缓冲区大小2048
-                .ReadTimeout = -1  '超时时间
-                .WriteTimeout = -1
+                .ReadTimeout = SerialPort.InfiniteTimeout  '超时时间
+                .WriteTimeout = SerialPort.InfiniteTimeout
             End With
             Select Case StopbitCB2.SelectedIndex
                 Case 0
